@@ -1,0 +1,53 @@
+Partial Class Form1_Old
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl_Form1 As TabControl
+    Friend WithEvents TabPage_Main As TabPage
+    Friend WithEvents TabPage_Tojiru As TabPage
+    Friend WithEvents TabPage_Menseki As TabPage
+    Friend WithEvents TabPage_About As TabPage
+    Friend WithEvents TextBox1_About As TextBox
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents Button_Sex_Calc As Button
+    Friend WithEvents TextBox_Age_Calc As TextBox
+    Friend WithEvents Label_Age As Label
+    Friend WithEvents Label_Setake As Label
+    Friend WithEvents TextBox_Setake_Calc As TextBox
+    Friend WithEvents Label_Mekata As Label
+    Friend WithEvents TextBox_Mekata_Calc As TextBox
+    Friend WithEvents TabPage_Sansyou As TabPage
+    Friend WithEvents Label_Sex As Label
+    Friend WithEvents TabPage_BSA As TabPage
+    Friend WithEvents Label__sCCr1 As Label
+    Friend WithEvents TextBox_sCCr2_Calc As TextBox
+    Friend WithEvents Label__sCys1 As Label
+    Friend WithEvents TextBox_sCys2_Calc As TextBox
+    Friend WithEvents Label_sCys3 As Label
+    Friend WithEvents Label__sCCr3 As Label
+    Friend WithEvents Button_Clear As Button
+    Friend WithEvents Label_eGFR_H3 As Label
+    Friend WithEvents Label_eGFR_H1 As Label
+    Friend WithEvents Label_eGFR_K3 As Label
+    Friend WithEvents Label_eGFR_K1 As Label
+    Friend WithEvents Label_eCCr_K3 As Label
+    Friend WithEvents Label_eCCr_K1 As Label
+    Friend WithEvents Label_eCCr_H3 As Label
+    Friend WithEvents Label_eCCr_H1 As Label
+    Friend WithEvents Label_Yasuda3 As Label
+    Friend WithEvents Label_Yasuda1 As Label
+    Friend WithEvents Label_eGFRcys_K3 As Label
+    Friend WithEvents Label_eGFRcys_K1 As Label
+    Friend WithEvents Label_eGFRcys_H3 As Label
+    Friend WithEvents Label_eGFRcys_H1 As Label
+    Friend WithEvents Label_DuBios3 As Label
+    Friend WithEvents Label_DuBios1 As Label
+    Friend WithEvents Label_eGFR_H2 As Label
+    Friend WithEvents Label_DuBios2 As Label
+    Friend WithEvents Label_eGFRcys_K2 As Label
+    Friend WithEvents Label_eGFRcys_H2 As Label
+    Friend WithEvents Label_Yasuda2 As Label
+    Friend WithEvents Label_eCCr_K2 As Label
+    Friend WithEvents Label_eCCr_H2 As Label
+    Friend WithEvents Label_eGFR_K2 As Label
+    Friend WithEvents Label_Setake_BSA As Label
+End Class
