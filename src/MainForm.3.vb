@@ -1,13 +1,6 @@
 Partial Public Class MainForm
     Inherits Form
 
-    ''' <summary>
-    ''' A value of 0 means "not entered". Keisan_Check and Keisan_DuBois multiply inputs together,
-    ''' so any zero blocks the formulas that need it.
-    ''' </summary>
-    Dim Sex_Calc, Age_Calc, Setake_Calc, Mekata_Calc, DuBois_BSA, sCCr_Calc, sCys_Calc,
-        eCCr_CG, eGFR_cr, eGFR_cys As Object
-
     Private Sub TextBox_Age_Leave(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.Leave
         temp_S = Kazu_Dake(TextBox_Age_Calc.Text)
         ' A "*" from Kazu_Dake is treated as no usable number: the value resets to 0 and the box
@@ -335,7 +328,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Keisan_DuBois(Setake_h As Double, Mekata_h As Short)
+    Private Sub Keisan_DuBois(Setake_h As Double, Mekata_h As Double)
         ' The reset to 0 makes every "DuBois_BSA > 0" check skip size adjustment until both height
         ' and weight are entered.
         DuBois_BSA = 0

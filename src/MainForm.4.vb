@@ -6,14 +6,9 @@ Partial Public Class MainForm
 #End Region
 
 #Region "BSA 表作成"
-    ''' <summary>
-    ''' Weight arrives as Short, so the single decimal the weight box allows is rounded to a whole
-    ''' kilogram before any formula runs: 62.6 becomes 63, and 62.5 becomes 62 because VB rounds
-    ''' halves to even.
-    ''' </summary>
     Private Sub Keisan_BSA( _
        ByVal Setake_h As Double, _
-       ByVal Mekata_h As Short _
+       ByVal Mekata_h As Double _
     )
 
         ' The Leave handlers store 0 for a missing value, so the table is only recomputed once
@@ -287,7 +282,6 @@ Partial Public Class MainForm
                 MsgBox1B.ShowDialog()
             End If
 
-            ' Weight keeps one decimal here, but Keisan_BSA receives it as a whole number.
             TextBox_Mekata_BSA.Text = Keta_Moji(Mekata_BSA, 1)
             TextBox_Mekata_BSA.BackColor = Color.White
 
@@ -342,6 +336,7 @@ Partial Public Class MainForm
         eCCr_CG = 0
         eGFR_cr = 0
         eGFR_cys = 0
+        DuBois_BSA = 0
 
         Label_eGFR_H2.Text = "**.**"
         Label_eGFR_K2.Text = "**.**"

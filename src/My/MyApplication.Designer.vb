@@ -12,7 +12,6 @@ Namespace My
             Me.EnableVisualStyles = true
             Me.SaveMySettingsOnExit = false
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
-            Me.HighDpiMode = System.Windows.Forms.HighDpiMode.DpiUnawareGdiScaled
         End Sub
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
