@@ -1,7 +1,7 @@
 ' Form logic for a kidney-function calculator in which each numeric text box filters keystrokes,
 ' clears its placeholder on entry, and on leaving parses, clamps and redisplays its value into a
 ' form-level field. Leaving the height or weight box recomputes body surface area and rescales any
-' results already held. Leaving the creatinine or cystatin C box runs Keisan_Check, which calls
+' results already held. Leaving the age, weight or a lab box runs Keisan_Check, which calls
 ' each formula only when the fields it needs are nonzero. The formulas keep unadjusted results in
 ' eCCr_CG, eGFR_cr and eGFR_cys and write both those and their body-size-rescaled forms to labels,
 ' so what is shown depends on the order in which boxes are filled. Unusable input sets its field
@@ -13,9 +13,8 @@ Partial Public Class Form1_Old
 
     ''' <summary>
     ''' A "*" result sets Age_Calc to 0, shows "**" and stops; otherwise the age is clamped to
-    ''' 18–95, so 12 becomes 18 and a modal dialog reports both the typed text and 18. No
-    ''' calculation starts here; results take up the new age the next time a creatinine or cystatin
-    ''' box is left.
+    ''' 18–95, so 12 becomes 18 and a modal dialog reports both the typed text and 18. Keisan_Check
+    ''' then reruns the results with the new age.
     ''' </summary>
     Private Sub TextBox_Age_Leave(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.Leave
         temp_S = Kazu_Dake(TextBox_Age_Calc.Text)
@@ -41,6 +40,7 @@ Partial Public Class Form1_Old
         End If
         TextBox_Age_Calc.Text = Keta_Moji(Age_Calc, 0)
         TextBox_Age_Calc.BackColor = Color.White
+        Keisan_Check()
     End Sub
 
 
@@ -201,7 +201,7 @@ Partial Public Class Form1_Old
 
     ''' <summary>
     ''' Same flow as the height handler with a 20–150 range, so 12.5 becomes 20 before body surface
-    ''' area is recalculated.
+    ''' area and the results are recalculated.
     ''' </summary>
     Private Sub TextBox_Mekata_Leave(sender As Object, e As EventArgs) Handles TextBox_Mekata_Calc.Leave
         temp_S = Kazu_Dake(TextBox_Mekata_Calc.Text)
@@ -228,6 +228,7 @@ Partial Public Class Form1_Old
         TextBox_Mekata_Calc.Text = Keta_Moji(Mekata_Calc, 1)
         TextBox_Mekata_Calc.BackColor = Color.White
         Keisan_DuBois(Setake_Calc, Mekata_Calc)
+        Keisan_Check()
     End Sub
     Private Sub TextBox_sCCr2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_sCCr2_Calc.KeyPress
         If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = "."c Or e.KeyChar = Chr(Keys.Back)) Then
@@ -333,7 +334,7 @@ Partial Public Class Form1_Old
     ''' still runs once age and creatinine are set.
     ''' </summary>
     Private Sub Keisan_Check()
-        If Setake_Calc * Mekata_Calc * sCCr_Calc > 0 Then Keisan_CCr()
+        If Age_Calc * Mekata_Calc * sCCr_Calc > 0 Then Keisan_CCr()
         If Age_Calc * sCCr_Calc > 0 Then Keisan_eGFRcreat()
         If Age_Calc * sCys_Calc > 0 Then Keisan_eGFRcys()
     End Sub

@@ -29,6 +29,7 @@ Partial Public Class MainForm
         End If
         TextBox_Age_Calc.Text = Keta_Moji(Age_Calc, 0)
         TextBox_Age_Calc.BackColor = Color.White
+        Keisan_Check()
     End Sub
 
     Private Sub TextBox_Age_Enter(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.Enter
@@ -174,6 +175,7 @@ Partial Public Class MainForm
         TextBox_Mekata_Calc.Text = Keta_Moji(Mekata_Calc, 1)
         TextBox_Mekata_Calc.BackColor = Color.White
         Keisan_DuBois(Setake_Calc, Mekata_Calc)
+        Keisan_Check()
     End Sub
     Private Sub TextBox_sCCr2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_sCCr2_Calc.KeyPress
         If Not ((e.KeyChar >= Chr(&H30) And e.KeyChar <= Chr(&H39)) Or e.KeyChar = Chr(&H2E) Or e.KeyChar = Chr(&H8)) Then
@@ -256,7 +258,7 @@ Partial Public Class MainForm
     Private Sub Keisan_Check()
         ' A product > 0 requires every factor to be non-zero, so each formula runs only once its
         ' inputs are entered. Sex_Calc is not part of this test.
-        If Setake_Calc * Mekata_Calc * sCCr_Calc > 0 Then
+        If Age_Calc * Mekata_Calc * sCCr_Calc > 0 Then
             Keisan_CCr()
         End If
         If Age_Calc * sCCr_Calc > 0 Then

@@ -22,7 +22,7 @@ Public Class MainOld
 	Private Sub MainForm_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
 	End Sub
 	Private Sub TabControl_MainForm_Clicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
-		temp_S = "TabControl_MainForm.SelectedTab.Name"
+		temp_S = TabControl_Form1.SelectedTab.Name
 		MsgBox1B.Label_1_MsgBox1B.Text = "Ｔａｂ 選択 "
 		MsgBox1B.Label_2_MsgBox1B.Text = "クリック　：　" & temp_S
 		MsgBox1B.Button_Close_MsgBox1B.BackColor = iro_Dame

@@ -10,7 +10,7 @@ Public NotInheritable Class MsgBox2B
             Item_Text = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
         End If
 
-        Me.Text = String.Format("確認", Item_Text)
+        Me.Text = String.Format("確認 - {0}", Item_Text)
     End Sub
 
     ''' <summary>

@@ -102,6 +102,19 @@ Namespace Tests
                 Shows("Label_eCCr_K2", "**.**")
             End Sub)
 
+            Test("clearance waits for the age, and follows a later age or weight", Sub()
+                Find(Of Button)(MainWin, "Button_Clear").PerformClick()
+                TypeIn(MainWin, "TextBox_Setake_Calc", "170")
+                TypeIn(MainWin, "TextBox_Mekata_Calc", "60")
+                TypeIn(MainWin, "TextBox_sCCr2_Calc", "1")
+                Shows("Label_eCCr_K2", "**.**")           ' not (140−0)×60/72
+                TypeIn(MainWin, "TextBox_Age_Calc", "60")
+                Shows("Label_eCCr_K2", "66.67")
+                Shows("Label_eGFR_H2", "59.91")
+                TypeIn(MainWin, "TextBox_Mekata_Calc", "72")
+                Shows("Label_eCCr_K2", "80.00")           ' (140−60)×72/72
+            End Sub)
+
             Test("Kazu_Dake keeps digits and dots of a mixed entry; Keta_Moji rounds half away from zero", Sub()
                 TypeIn(MainWin, "TextBox_Age_Calc", "6a0.4")
                 Shows("TextBox_Age_Calc", "60")
@@ -155,13 +168,22 @@ Namespace Tests
                 Next
             End Sub)
 
-            Test("old-version screens Form1_Old and MainOld open", Sub()
+            Test("old-version screens Form1_Old and MainOld open; Form1_Old's clearance waits for the age and follows the weight", Sub()
                 For Each old As Form In {New Form1_Old(), New MainOld()}
                     AnswerDialog("Button_Close_MsgBox1B")      ' Form1_Old greets with MsgBox1B when shown
                     old.Show()
                     Expect(old.Visible, True, old.Name)
                     old.Close()
                 Next
+                Dim calc As New Form1_Old()
+                TypeIn(calc, "TextBox_Setake_Calc", "170")
+                TypeIn(calc, "TextBox_Mekata_Calc", "60")
+                TypeIn(calc, "TextBox_sCCr2_Calc", "1")
+                Expect(Find(Of Label)(calc, "Label_eCCr_K2").Text, "**.**", "Form1_Old eCCr without age")
+                TypeIn(calc, "TextBox_Age_Calc", "60")
+                Expect(Find(Of Label)(calc, "Label_eCCr_K2").Text, "66.67", "Form1_Old eCCr after age")
+                TypeIn(calc, "TextBox_Mekata_Calc", "72")
+                Expect(Find(Of Label)(calc, "Label_eCCr_K2").Text, "80.00", "Form1_Old eCCr after weight")
             End Sub)
 
             Test("choosing the close tab ends the program", Sub()
