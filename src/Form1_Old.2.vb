@@ -156,7 +156,7 @@ Partial Public Class Form1_Old
     Private Sub TextBox_Age_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Age_Calc.KeyPress
         ' And binds tighter than Or, so the key passes if it is a digit or it is Backspace. Enter
         ' is suppressed here and handled in KeyDown.
-        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = ChrW(Keys.Back)) Then
+        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = ControlChars.Back) Then
             '0-9と、バックスペース以外の時は、イベントをキャンセルする
             e.Handled = True
         End If

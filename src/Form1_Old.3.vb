@@ -96,7 +96,7 @@ Partial Public Class Form1_Old
     ''' Backspace.
     ''' </summary>
     Private Sub TextBox_Setake_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Setake_Calc.KeyPress
-        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = Chr(Keys.Back)) Then
+        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = ControlChars.Back) Then
             ''  tekigai no moji wa nyuuryoku fukanou 
             e.Handled = True
         End If
@@ -169,7 +169,7 @@ Partial Public Class Form1_Old
     ''' Same filter as height but also allows '.', so the weight can be fractional.
     ''' </summary>
     Private Sub TextBox_Mekata_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Mekata_Calc.KeyPress
-        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = "."c Or e.KeyChar = Chr(Keys.Back)) Then
+        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = "."c Or e.KeyChar = ControlChars.Back) Then
             ''  tekigai no moji wa nyuuryoku fukanou 
             e.Handled = True
         End If
@@ -231,7 +231,7 @@ Partial Public Class Form1_Old
         Keisan_Check()
     End Sub
     Private Sub TextBox_sCCr2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_sCCr2_Calc.KeyPress
-        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = "."c Or e.KeyChar = Chr(Keys.Back)) Then
+        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = "."c Or e.KeyChar = ControlChars.Back) Then
             ''  tekigai no moji wa nyuuryoku fukanou 
             e.Handled = True
         End If
@@ -280,7 +280,7 @@ Partial Public Class Form1_Old
     End Sub
 
     Private Sub TextBox_sCys2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_sCys2_Calc.KeyPress
-        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = "."c Or e.KeyChar = Chr(Keys.Back)) Then
+        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c Or e.KeyChar = "."c Or e.KeyChar = ControlChars.Back) Then
             ''  tekigai no moji wa nyuuryoku fukanou 
             e.Handled = True
         End If

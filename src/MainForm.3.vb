@@ -69,7 +69,7 @@ Partial Public Class MainForm
     Private Sub TextBox_Setake_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Setake_Calc.KeyPress
         ' Only digits 0–9 and backspace get through, so height is a whole number. Weight and the
         ' lab boxes also allow ".".
-        If Not ((e.KeyChar >= Chr(&H30) And e.KeyChar <= Chr(&H39)) Or e.KeyChar = Chr(&H8)) Then
+        If Not ((e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub
@@ -126,7 +126,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub TextBox_Mekata_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Mekata_Calc.KeyPress
-        If Not ((e.KeyChar >= Chr(&H30) And e.KeyChar <= Chr(&H39)) Or e.KeyChar = Chr(&H2E) Or e.KeyChar = Chr(&H8)) Then
+        If Not ((e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or e.KeyChar = "."c Or e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class MainForm
         Keisan_Check()
     End Sub
     Private Sub TextBox_sCCr2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_sCCr2_Calc.KeyPress
-        If Not ((e.KeyChar >= Chr(&H30) And e.KeyChar <= Chr(&H39)) Or e.KeyChar = Chr(&H2E) Or e.KeyChar = Chr(&H8)) Then
+        If Not ((e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or e.KeyChar = "."c Or e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub TextBox_sCys2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_sCys2_Calc.KeyPress
-        If Not ((e.KeyChar >= Chr(&H30) And e.KeyChar <= Chr(&H39)) Or e.KeyChar = Chr(&H2E) Or e.KeyChar = Chr(&H8)) Then
+        If Not ((e.KeyChar >= "0"c And e.KeyChar <= "9"c) Or e.KeyChar = "."c Or e.KeyChar = ControlChars.Back) Then
             e.Handled = True
         End If
     End Sub

@@ -137,7 +137,7 @@ Public Class MainOld
 	''' typed and entries are whole numbers.
 	''' </summary>
 	Private Sub TextBox_Age_KeyPress(sender As Object, e As KeyPressEventArgs)
-		If Not (("0"c <= e.KeyChar And e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back)) Then
+		If Not (("0"c <= e.KeyChar And e.KeyChar <= "9"c) Or e.KeyChar = ControlChars.Back) Then
 			e.Handled = True
 		End If
 	End Sub
@@ -233,7 +233,7 @@ Public Class MainOld
 	''' Same digit-and-Backspace filter as the age box.
 	''' </summary>
 	Private Sub TextBox_Setake_KeyPress(sender As Object, e As KeyPressEventArgs)
-		If Not (("0"c <= e.KeyChar And e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back)) Then
+		If Not (("0"c <= e.KeyChar And e.KeyChar <= "9"c) Or e.KeyChar = ControlChars.Back) Then
 			e.Handled = True
 		End If
 	End Sub
@@ -294,7 +294,7 @@ Public Class MainOld
 		End If
 	End Sub
 	Private Sub TextBox_Mekata_KeyPress(sender As Object, e As KeyPressEventArgs)
-		If Not (("0"c <= e.KeyChar And e.KeyChar <= "9"c) Or e.KeyChar = ChrW(Keys.Back)) Then
+		If Not (("0"c <= e.KeyChar And e.KeyChar <= "9"c) Or e.KeyChar = ControlChars.Back) Then
 			e.Handled = True
 		End If
 	End Sub
