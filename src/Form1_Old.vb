@@ -30,17 +30,17 @@ Partial Public Class Form1_Old
     ''' Integer each starts with. Sex_Calc alone starts at 1; the rest start at 0.
     ''' </summary>
     Private Sex_Calc As Object = 1
-    Private Age_Calc As Object = CInt(0)
-    Private Setake_Calc As Object = CInt(0)
-    Private Mekata_Calc As Object = CInt(0)
-    Private Setake_BSA As Object = CInt(0)
-    Private Mekata_BSA As Object = CInt(0)
-    Private DuBois_BSA As Object = CInt(0)
-    Private sCCr_Calc As Object = CInt(0)
-    Private sCys_Calc As Object = CInt(0)
-    Private eCCr_CG As Object = CInt(0)
-    Private eGFR_cr As Object = CInt(0)
-    Private eGFR_cys As Object = CInt(0)
+    Private Age_Calc As Object = 0
+    Private Setake_Calc As Object = 0
+    Private Mekata_Calc As Object = 0
+    Private Setake_BSA As Object = 0
+    Private Mekata_BSA As Object = 0
+    Private DuBois_BSA As Object = 0
+    Private sCCr_Calc As Object = 0
+    Private sCys_Calc As Object = 0
+    Private eCCr_CG As Object = 0
+    Private eGFR_cr As Object = 0
+    Private eGFR_cys As Object = 0
     ''' <summary>
     ''' Scratch fields shared by all methods of the form; a value one call leaves in them is
     ''' still there for the next call.
