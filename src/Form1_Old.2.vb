@@ -111,13 +111,13 @@ Partial Public Class Form1_Old
 
     Public Function Kazu_Dake(hikisuu As String) As String
         Dim s_number, result As String
-        Dim bff As System.Text.RegularExpressions.Regex
+        Dim re As System.Text.RegularExpressions.Regex
 
         s_number = hikisuu
         '検索パターンを作成（数字と．のみ）
-        bff = New System.Text.RegularExpressions.Regex("[^0-9.]")
+        re = New System.Text.RegularExpressions.Regex("[^0-9.]")
         '空白にする（数字のみになる）
-        result = bff.Replace(s_number, "")
+        result = re.Replace(s_number, "")
         '比較
         If Not (IsNumeric(result)) Then result = "*"
 

@@ -74,7 +74,7 @@ Partial Public Class Form1_Old
 
     End Sub
 
-    Private Sub TextBox_Age_LostForcus(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.Leave
+    Private Sub TextBox_Age_LostFocus(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.Leave
 
     End Sub
 

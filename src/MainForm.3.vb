@@ -54,7 +54,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub TextBox_Age_LostForcus(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.Leave
+    Private Sub TextBox_Age_LostFocus(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.Leave
     End Sub
 
     Private Sub TextBox_Age_Activated(sender As Object, e As EventArgs) Handles TextBox_Age_Calc.GotFocus

@@ -29,8 +29,8 @@ Partial Public Class MainForm
 
         ' With 170 cm and 60 kg: 60^0.425 ≈ 5.698, 170^0.725 ≈ 41.41, and the product times
         ' 0.007184 ≈ 1.695, shown as about 1.70 m².
-        Dim seg As Double = (temp_D1 * temp_D2 * 0.007184)
-        Label_DuBios2_BSA.Text = Keta_Moji(seg, 3)
+        Dim temp_BSA As Double = (temp_D1 * temp_D2 * 0.007184)
+        Label_DuBios2_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '<!-- Takahira ------------------------------------------------------------>
         'BSA(m2)=W^0.425*H^0.725*72.46
@@ -38,15 +38,15 @@ Partial Public Class MainForm
         temp_D2 = (Setake_h ^ 0.725)
         ' Same exponents as DuBois. Dividing by 10000 turns 72.46 into the m² coefficient
         ' 0.007246, so this result runs about 0.9% above DuBois for any input.
-        seg = (temp_D1 * temp_D2 * 72.46 / 10000)
-        Label_Takahira12_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 72.46 / 10000)
+        Label_Takahira12_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '<!-- 修正Takahira（DuBois法に近い）------------------------------------>
         'BSA(m2)=W^0.427*H^0.715*74.49
         temp_D1 = (Mekata_h ^ 0.427)
         temp_D2 = (Setake_h ^ 0.715)
-        seg = (temp_D1 * temp_D2 * 74.49 / 10000)
-        Label_Takahira22_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 74.49 / 10000)
+        Label_Takahira22_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '<!-- Fujimoto -------------------------------------------------------->
         ' 子供用 -> 生後11～17歳 Z=X^0.655*Y^0.473*95.68
@@ -55,8 +55,8 @@ Partial Public Class MainForm
         temp_D1 = (Setake_h ^ 0.655)
         temp_D2 = (Mekata_h ^ 0.473)
 
-        seg = (temp_D1 * temp_D2 * 95.68 / 10000)
-        Label_Fujimoto12_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 95.68 / 10000)
+        Label_Fujimoto12_BSA.Text = Keta_Moji(temp_BSA, 3)
 
 
         ' 大人用１ -> 18歳以上　Z=X^0.362*Y^0.423*381.89
@@ -65,8 +65,8 @@ Partial Public Class MainForm
         temp_D1 = (Setake_h ^ 0.362)
         temp_D2 = (Mekata_h ^ 0.423)
 
-        seg = (temp_D1 * temp_D2 * 381.89 / 10000)
-        Label_Fujimoto22_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 381.89 / 10000)
+        Label_Fujimoto22_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         ' 大人用２
         'Z=X^0.663*Y^0.444*88.83
@@ -75,8 +75,8 @@ Partial Public Class MainForm
         temp_D1 = (Setake_h ^ 0.663)
         temp_D2 = (Mekata_h ^ 0.444)
 
-        seg = (temp_D1 * temp_D2 * 88.83 / 10000)
-        Label_Fujimoto32_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 88.83 / 10000)
+        Label_Fujimoto32_BSA.Text = Keta_Moji(temp_BSA, 3)
         '------------------------------------------------------------------------------------------
 
         '<!-- Mosteller:N Engl J Med 317:1098, 1987 ----------------------------------->
@@ -86,8 +86,8 @@ Partial Public Class MainForm
         temp_D1 = Mekata_h * Setake_h / 3600
 
         ' With 170 cm and 60 kg: 60 * 170 / 3600 ≈ 2.833, whose square root ≈ 1.683 m².
-        seg = Math.Sqrt(temp_D1)
-        Label_Mosteller2_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = Math.Sqrt(temp_D1)
+        Label_Mosteller2_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '------------------------------------------------------------------------------------------
         '【Kurazumi (健康科学　2009 年　31 巻　P. 27-31）】
@@ -103,20 +103,20 @@ Partial Public Class MainForm
         '【一般成人（18 歳以上)】
         temp_D1 = (Setake_h ^ 0.693)
         temp_D2 = (Mekata_h ^ 0.383)
-        seg = (temp_D1 * temp_D2 * 100.315 / 10000)
-        Label_Kurazumi12_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 100.315 / 10000)
+        Label_Kurazumi12_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '【JISA 1989 年】
         temp_D1 = (Setake_h ^ 0.833)
         temp_D2 = (Mekata_h ^ 0.362)
-        seg = (temp_D1 * temp_D2 * 53.189 / 10000)
-        Label_Kurazumi22_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 53.189 / 10000)
+        Label_Kurazumi22_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '【児童（6 - 18 歳未満）】
         temp_D1 = (Setake_h ^ 0.627)
         temp_D2 = (Mekata_h ^ 0.445)
-        seg = (temp_D1 * temp_D2 * 110.529 / 10000)
-        Label_Kurazumi32_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 110.529 / 10000)
+        Label_Kurazumi32_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '＊＊Schlich :
         'BSA（cubic cm）＝0.7457*Wt^0.425*Ht^0.725 :（再掲)
@@ -139,14 +139,14 @@ Partial Public Class MainForm
         temp_D1 = (Setake_h ^ 1.08)
         temp_D2 = (Mekata_h ^ 0.46)
 
-        seg = (temp_D1 * temp_D2 * 9.75482 / 10000)
-        Label_Schlich12_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 9.75482 / 10000)
+        Label_Schlich12_BSA.Text = Keta_Moji(temp_BSA, 3)
 
         '【AGE 17.01-82.52】
         temp_D1 = (Setake_h ^ 1.24)
         temp_D2 = (Mekata_h ^ 0.38)
-        seg = (temp_D1 * temp_D2 * 5.79479 / 10000)
-        Label_Schlich22_BSA.Text = Keta_Moji(seg, 3)
+        temp_BSA = (temp_D1 * temp_D2 * 5.79479 / 10000)
+        Label_Schlich22_BSA.Text = Keta_Moji(temp_BSA, 3)
 
     End Sub
     Private Sub TextBox_Setake_BSA_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Setake_BSA.KeyPress

@@ -216,7 +216,7 @@ Public Class MainOld
 	Private Sub TextBox_Age_Mouse_Enter(sender As Object, e As EventArgs)
 	End Sub
 
-	Private Sub TextBox_Age_LostForcus(sender As Object, e As EventArgs)
+	Private Sub TextBox_Age_LostFocus(sender As Object, e As EventArgs)
 	End Sub
 
 	Private Sub TextBox_Age_Activated(sender As Object, e As EventArgs)
