@@ -1,7 +1,7 @@
 Namespace Tests
     ''' <summary>
     ''' One test per job through the program's own forms, then the rules the jobs rest on.
-    ''' Expected values are worked out by hand from the formulas in MainForm.3.vb and MainForm.4.vb
+    ''' Expected values are worked out by hand from the formulas in MainForm.Calculation.vb and MainForm.BsaAndLinks.vb
     ''' for a 60-year-old, 170 cm, 60 kg, serum creatinine 1.00, serum cystatin C 1.00.
     ''' </summary>
     Module JobTests
