@@ -21,7 +21,7 @@ Namespace Tests
                                        If quitOnly Then
                                            Find(Of Button)(Application.OpenForms("Form1"), "Button_Quit").PerformClick()
                                        Else
-                                           JobTests.RunAll()
+                                           ScreenTests.RunAll()
                                        End If
                                    End Sub
             start.Start()

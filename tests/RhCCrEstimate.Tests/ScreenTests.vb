@@ -1,10 +1,10 @@
 Namespace Tests
     ''' <summary>
-    ''' One test per job through the program's own forms, then the rules the jobs rest on.
+    ''' One test per task of the program through its own forms, then the rules those tasks rest on.
     ''' Expected values are worked out by hand from the formulas in MainForm.Calculation.vb and MainForm.BsaAndLinks.vb
     ''' for a 60-year-old, 170 cm, 60 kg, serum creatinine 1.00, serum cystatin C 1.00.
     ''' </summary>
-    Module JobTests
+    Module ScreenTests
         Private MainWin As Form
 
         Private Sub Shows(name As String, expected As String)
