@@ -110,14 +110,13 @@ Partial Public Class Form1_Old
     End Function
 
     Public Function Kazu_Dake(hikisuu As String) As String
-        Dim s_number, result As String
+        Dim result As String
         Dim re As System.Text.RegularExpressions.Regex
 
-        s_number = hikisuu
         '検索パターンを作成（数字と．のみ）
         re = New System.Text.RegularExpressions.Regex("[^0-9.]")
         '空白にする（数字のみになる）
-        result = re.Replace(s_number, "")
+        result = re.Replace(hikisuu, "")
         '比較
         If Not (IsNumeric(result)) Then result = "*"
 
